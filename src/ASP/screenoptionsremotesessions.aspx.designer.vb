@@ -9,6 +9,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class preferences_screenoptionsremotesessions_aspx
         Inherits Global.preferences_screenoptionsremotesessions
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __fileDependencies As Object
