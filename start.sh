@@ -8,9 +8,7 @@ port=${PORT:-8080}
 run=${TMPDIR:-/tmp}/screenoptions-$port
 
 if [ "$1" = stop ]; then
-  for pid in "$run"/nginx.pid "$run"/mono.pid; do
-    [ -f "$pid" ] && kill "$(cat "$pid")" 2>/dev/null
-  done
+  kill $(cat "$run"/nginx.pid "$run"/mono.pid 2>/dev/null) 2>/dev/null || true
   rm -rf "$run"
   exit 0
 fi
