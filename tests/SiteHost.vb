@@ -3,7 +3,7 @@ Public Class SiteHost
     Implements IDisposable
 
     Public Shared ReadOnly Top As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
-    Public ReadOnly SiteFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly SiteFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
     Public ReadOnly Url As String
     Private ReadOnly Port As Integer
 
@@ -13,7 +13,8 @@ Public Class SiteHost
 
     Protected Sub New(PassiveNode As Boolean)
         FileIO.FileSystem.CopyDirectory(IO.Path.Combine(Top, "src"), SiteFolder)
-        If IO.Directory.Exists(DataFile("")) Then IO.Directory.Delete(DataFile(""), True)
+        Dim DataFolder As String = IO.Path.Combine(SiteFolder, "App_Data")
+        If IO.Directory.Exists(DataFolder) Then IO.Directory.Delete(DataFolder, True)
         If PassiveNode Then
             Dim Config As String = IO.Path.Combine(SiteFolder, "web.config")
             IO.File.WriteAllText(Config, IO.File.ReadAllText(Config).Replace("""PassiveNode"" value=""False""", """PassiveNode"" value=""True"""))
@@ -26,10 +27,6 @@ Public Class SiteHost
         Url = "http://127.0.0.1:" & Port & "/"
         Run("")
     End Sub
-
-    Public Function DataFile(Name As String) As String
-        Return IO.Path.Combine(SiteFolder, "App_Data", Name)
-    End Function
 
     Private Sub Run(Argument As String)
         Dim Start As New ProcessStartInfo("bash", "start.sh " & Argument) With {.WorkingDirectory = Top, .UseShellExecute = False}
