@@ -46,5 +46,6 @@ http {
 }
 EOF
 for _ in $(seq 100); do [ -S "$run/fastcgi.sock" ] && break; sleep 0.2; done
+[ -S "$run/fastcgi.sock" ] || { cat "$run/mono.log" >&2; exit 1; }
 nginx -c "$run/nginx.conf"
 echo "Serving http://127.0.0.1:$port/ - stop with: PORT=$port bash start.sh stop"
