@@ -24,9 +24,6 @@ Partial Public Class preferences_screenoptionsremotesessions
     End Sub
 
     Sub ApplyScreenCustomisations()
-        Dim Script As String = ""
-        Dim ScreenOptionsDataTable As New DataTable
-
         HostsRecords.Text = Session("HostsRecords")
 
         ' Stored values 0, 1 and 2 are list indexes, so the list order must match the mapping in
@@ -77,8 +74,7 @@ Partial Public Class preferences_screenoptionsremotesessions
         Passwordstate.User.UpdateRemoteSessionScreenOptions(Session("HostsRecords"), Session("HostsPagerStyle"), Session("ShowRemoteSessionStats"), RemoteSessionGraphType.SelectedValue, _
                                          RemoteSessionGraphTheme.SelectedValue, RefreshRemoteSessionGraph.SelectedValue)
 
-        Dim Script As String = "SaveAndClose();"
-        System.Web.UI.ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script.ToString, True)
+        System.Web.UI.ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", "SaveAndClose();", True)
 
     End Sub
 
