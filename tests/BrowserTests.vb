@@ -44,6 +44,9 @@ Public Class BrowserTests
             Browser.FindElement(By.Id("HostsRecords")).SendKeys("50")
             Browser.FindElement(By.LinkText("Save")).Click()
             Browser.SwitchTo().ParentFrame()
+            ' Save posts the dialog back; the main window hears of it only when the answer has come.
+            Dim Wait As New Support.UI.WebDriverWait(Browser, TimeSpan.FromSeconds(5))
+            Wait.Until(Function(Driver) Driver.FindElement(By.Id("Message")).Text <> "")
 
             Assert.Equal("Screen Options successfully Saved.", Browser.FindElement(By.Id("Message")).Text)
             Assert.False(Dialog.Displayed)
